@@ -153,6 +153,7 @@ Partial Public Class Form1
         Me.RTB_Temp.TabIndex = 9
         Me.RTB_Temp.TabStop = False
         Me.RTB_Temp.Text = ""
+        Me.RTB_Temp.WordWrap = False
         '
         'TB_HostName
         '

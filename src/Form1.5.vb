@@ -377,7 +377,8 @@ Partial Public Class Form1
             If ML > 0 Then
                 EndPos = LastPos
                 ' Steps forward through line feeds from LastPos. LastPos ends on the last line
-                ' feed before the marker, which marks the start of the host's chat line.
+                ' feed before the marker, which marks the start of the host's chat line (0 where
+                ' that line is the first).
                 While EndPos < ML
                     EndPos = InStr(LastPos + 1, RTB_Temp.Text, Chr(10))
                     If EndPos < ML Then LastPos = EndPos
@@ -385,7 +386,7 @@ Partial Public Class Form1
 
                 ' The host name runs from just after that line feed to the first ": ". For
                 ' example, "\nHostA:  ¤ Get A Clue! ¤ ..." gives "HostA".
-                EndPos = InStr(LastPos, RTB_Temp.Text, ": ")
+                EndPos = InStr(LastPos + 1, RTB_Temp.Text, ": ")
                 TB_HostName.Text = Mid(RTB_Temp.Text, LastPos + 1, EndPos - LastPos - 1)
             End If
             If TB_HostName.Text = "" Then
