@@ -378,10 +378,10 @@ Partial Public Class Form1
                 EndPos = LastPos
                 ' Steps forward through line feeds from LastPos. LastPos ends on the last line
                 ' feed before the marker, which marks the start of the host's chat line (0 where
-                ' that line is the first).
+                ' that line is the first); the steps end where no line feed follows.
                 While EndPos < ML
                     EndPos = InStr(LastPos + 1, RTB_Temp.Text, Chr(10))
-                    If EndPos < ML Then LastPos = EndPos
+                    If EndPos > 0 AndAlso EndPos < ML Then LastPos = EndPos Else Exit While
                 End While
 
                 ' The host name runs from just after that line feed to the first ": ". For

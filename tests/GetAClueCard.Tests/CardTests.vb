@@ -77,7 +77,7 @@ Public Class CardTests
     End Sub
 
     <Test> Public Sub RegisterTakesTheSenderOfTheLastGameLineEvenTheFirst()
-        Chat("HostA:  ¤ Get A Clue! ¤ New game", "Bob: hi")
+        File.WriteAllText("vzchat.txt", "HostA:  ¤ Get A Clue! ¤ New game")
         Card.Button_Register.PerformClick()
         Assert.AreEqual("HostA", Card.TB_HostName.Text)
 
