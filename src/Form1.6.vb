@@ -32,9 +32,9 @@ Partial Public Class Form1
                     SpaceAfterHostlength = InStr(TempCounter, RTB_Temp.Text, ":")
                     NewHost = Mid(RTB_Temp.Text, TempCounter, SpaceAfterHostlength - TempCounter)
                 End If
-                ' Lines from the two fixed sender names are never offered as hosts, and a name
-                ' already in the list is not added again.
-                If NewHost <> "<system>" And NewHost <> "Town Crier Thomas" Then ' don''t add duplicate
+                ' Lines from the two fixed sender names are never offered as hosts, nor is an ESP
+                ' line read before any name; a name already in the list is not added again.
+                If NewHost IsNot Nothing And NewHost <> "<system>" And NewHost <> "Town Crier Thomas" Then ' don''t add duplicate
                     If CB_ManualHost.Items.IndexOf(NewHost) = -1 Then
                         CB_ManualHost.Items.Add(NewHost)
                     End If

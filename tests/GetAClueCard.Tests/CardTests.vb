@@ -104,7 +104,7 @@ Public Class CardTests
     <Test> Public Sub ManualHostListsTheSendersAndSelectsOne()
         Chat("Bob: hi all")
         OpenManualHost()
-        Chat("<system>: Welcome", "Bob: hi", "ESP from Carol: psst", "Town Crier Thomas: news", "Bob: again", "Carol: hey")
+        Chat("ESP to Dave: psst", "<system>: Welcome", "Bob: hi", "ESP from Carol: psst", "Town Crier Thomas: news", "Bob: again", "Carol: hey")
         Card.Button_RefreshManualHost.PerformClick()
         CollectionAssert.AreEqual({"Bob", "Carol"}, Card.CB_ManualHost.Items)
 
