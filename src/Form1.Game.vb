@@ -1,6 +1,4 @@
 Imports GetAClueCard.modMain
-Imports GetAClueCard.modEnumerations
-Imports DapiHelper
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
