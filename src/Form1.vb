@@ -167,7 +167,7 @@ Partial Public Class Form1
     Friend WithEvents GameBoard28 As System.Windows.Forms.Label
 
 #End Region
-#Region " dapi foostuff "
+#Region " dapi Declares "
 
     ''' <summary>
     ''' Declare without Ansi, Unicode or Auto marshals each String as ANSI, and a Boolean return is
