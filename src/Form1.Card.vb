@@ -9,7 +9,7 @@ Partial Public Class Form1
 #End Region
 #Region "Manual Host"
     Private Function RefreshManualHost()
-        Dim CurLineNum As Integer = 1, SpaceAfterHostlength As Integer = 1, TempCounter As Integer = 1, NewHost As String
+        Dim LineFeedPos As Integer = 1, ColonPos As Integer = 1, LineStart As Integer = 1, NewHost As String
         Dim TempString As Object = New String(vbNullChar, 32678)
         RTB_Temp.Text = DapiGetText(TempString, Len(TempString), 1500)
         ' A grab with fewer than 6 characters is treated as a timeout and leaves the host list
@@ -18,19 +18,19 @@ Partial Public Class Form1
             MsgBox("Dapi Time Out, Error no text grabbed")
         Else
             CB_ManualHost.Items.Clear()
-            ' CurLineNum holds the position of the last line feed found. InStr returns 0 once no
+            ' LineFeedPos holds the position of the last line feed found. InStr returns 0 once no
             ' line feed is left, which ends the loop.
-            Do While CurLineNum < RTB_Temp.TextLength - 2 And CurLineNum > 0
-                If Mid(RTB_Temp.Text, TempCounter, 4) = "ESP " Then 'Only Acts upon ESPs
-                    If Mid$(RTB_Temp.Text, TempCounter, 8) = "ESP from" Then 'Ignore ESPs for Groups for now
-                        SpaceAfterHostlength = InStr(TempCounter, RTB_Temp.Text, ":")
+            Do While LineFeedPos < RTB_Temp.TextLength - 2 And LineFeedPos > 0
+                If Mid(RTB_Temp.Text, LineStart, 4) = "ESP " Then 'Only Acts upon ESPs
+                    If Mid$(RTB_Temp.Text, LineStart, 8) = "ESP from" Then 'Ignore ESPs for Groups for now
+                        ColonPos = InStr(LineStart, RTB_Temp.Text, ":")
                         ' "ESP from " is 9 characters. For "ESP from Host: hi", the colon sits 13
                         ' characters after the line start, giving 13 - 9 = 4 characters, "Host".
-                        NewHost = Mid(RTB_Temp.Text, TempCounter + 9, SpaceAfterHostlength - TempCounter - 9)
+                        NewHost = Mid(RTB_Temp.Text, LineStart + 9, ColonPos - LineStart - 9)
                     End If
                 Else
-                    SpaceAfterHostlength = InStr(TempCounter, RTB_Temp.Text, ":")
-                    NewHost = Mid(RTB_Temp.Text, TempCounter, SpaceAfterHostlength - TempCounter)
+                    ColonPos = InStr(LineStart, RTB_Temp.Text, ":")
+                    NewHost = Mid(RTB_Temp.Text, LineStart, ColonPos - LineStart)
                 End If
                 ' Lines from the two fixed sender names are never offered as hosts, nor is an ESP
                 ' line read before any name; a name already in the list is not added again.
@@ -39,8 +39,8 @@ Partial Public Class Form1
                         CB_ManualHost.Items.Add(NewHost)
                     End If
                 End If
-                CurLineNum = InStr(CurLineNum + 1, RTB_Temp.Text, Chr(10))
-                TempCounter = CurLineNum + 1
+                LineFeedPos = InStr(LineFeedPos + 1, RTB_Temp.Text, Chr(10))
+                LineStart = LineFeedPos + 1
             Loop
         End If
     End Function
@@ -51,8 +51,8 @@ Partial Public Class Form1
             Dim guess As String
             ' AfterSend(0) is never filled. Slots 1 to 4 hold the suspect, victim, room and
             ' weapon.
-            Dim yay As Boolean, I1, I2 As Integer, AfterSend() As String = New String(4) {}
-            yay = True
+            Dim AllSelected As Boolean, I1, I2 As Integer, AfterSend() As String = New String(4) {}
+            AllSelected = True
             For I1 = 0 To 3
                 For I2 = 1 To 7
                     ' The 28 entries form four groups of seven, indexed 1 to 28: suspects 1-7,
@@ -63,11 +63,11 @@ Partial Public Class Form1
                         ' error below fires only when a group has none checked.
                         I2 = 8
                     ElseIf I2 = 7 Then
-                        yay = False
+                        AllSelected = False
                     End If
                 Next
             Next
-            If yay Then
+            If AllSelected Then
                 ' The private form is the four names separated by commas, with a trailing comma.
                 guess = AfterSend.GetValue(1).ToString & "," & AfterSend.GetValue(2).ToString & "," & AfterSend.GetValue(3).ToString & "," & AfterSend.GetValue(4).ToString & ","
                 DapiESP(TB_HostName.Text, guess, 5000)
@@ -78,19 +78,19 @@ Partial Public Class Form1
     Private Sub Button_SendPublicGuess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SendPublicGuess.Click
         If (MsgBox("Are you sure you want to send a Public Guess (Outloud)", MsgBoxStyle.YesNo) = vbYes) Then
             Dim guess As String
-            Dim yay As Boolean, I1, I2 As Integer, AfterSend() As String = New String(4) {}
-            yay = True
+            Dim AllSelected As Boolean, I1, I2 As Integer, AfterSend() As String = New String(4) {}
+            AllSelected = True
             For I1 = 0 To 3
                 For I2 = 1 To 7
                     If GameBoardRB(I1 * 7 + I2).Checked = True Then
                         AfterSend.SetValue(GameBoardLabels(I1 * 7 + I2).Text.ToString, I1 + 1)
                         I2 = 8
                     ElseIf I2 = 7 Then
-                        yay = False
+                        AllSelected = False
                     End If
                 Next
             Next
-            If yay Then
+            If AllSelected Then
                 guess = AfterSend.GetValue(1).ToString & " killed " & AfterSend.GetValue(2).ToString & " in " & AfterSend.GetValue(3).ToString & " with the " & AfterSend.GetValue(4).ToString
                 DapiSpeak(guess, 5000)
             Else : MsgBox("Error, You need to select 1 in each of Suspects,Victims,Rooms & Weapons")
@@ -105,23 +105,23 @@ Partial Public Class Form1
         RightClick = True
     End Sub
     Private Sub GameBoardLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim LabNum As Integer = MakeNumber(CType(sender, Control).Name), CurFont As Integer
+        Dim LabNum As Integer = MakeNumber(CType(sender, Control).Name), CurIndex As Integer
         If RightClick Then
-            CurFont = LabelFonts.GetValue(LabNum)
-            CurFont += 1
+            CurIndex = LabelFonts.GetValue(LabNum)
+            CurIndex += 1
             ' Both cycles wrap back to index 0 after the last entry.
-            If CurFont >= FontTypes.Length Then CurFont = 0
-            LabelFonts.SetValue(CurFont, LabNum)
-            GameBoardLabels(LabNum).Font = CType(FontTypes.GetValue(CurFont), Font)
+            If CurIndex >= FontTypes.Length Then CurIndex = 0
+            LabelFonts.SetValue(CurIndex, LabNum)
+            GameBoardLabels(LabNum).Font = CType(FontTypes.GetValue(CurIndex), Font)
         Else
-            CurFont = LabelColours.GetValue(LabNum)
-            CurFont += 1
-            If CurFont >= Colours.Length Then CurFont = 0
-            LabelColours.SetValue(CurFont, LabNum)
+            CurIndex = LabelColours.GetValue(LabNum)
+            CurIndex += 1
+            If CurIndex >= Colours.Length Then CurIndex = 0
+            LabelColours.SetValue(CurIndex, LabNum)
             ' Colours and Colours2 are parallel, giving the back and fore colour for the same
             ' index.
-            GameBoardLabels(LabNum).BackColor = CType(Colours.GetValue(CurFont), Color)
-            GameBoardLabels(LabNum).ForeColor = CType(Colours2.GetValue(CurFont), Color)
+            GameBoardLabels(LabNum).BackColor = CType(Colours.GetValue(CurIndex), Color)
+            GameBoardLabels(LabNum).ForeColor = CType(Colours2.GetValue(CurIndex), Color)
         End If
         RunBackUp()
         RightClick = False
@@ -192,7 +192,7 @@ Partial Public Class Form1
             ' the success and error paths.
             Enabled = False
             RTB_Temp.LoadFile(recoverpath & "\GetAClueCard.hbu", RichTextBoxStreamType.PlainText)
-            Dim SaveLoc As Integer = 1, SaveLoc2, MyValue, ColourValue As Integer
+            Dim SaveLoc As Integer = 1, SaveLoc2, LineEnd, StoredIndex As Integer
             ' SaveLoc2 points at the first asterisk of the marker, or is 1 when the marker is
             ' missing. The marker and its line feed take 21 characters, so the free text starts at
             ' SaveLoc2 + 21.
@@ -206,32 +206,32 @@ Partial Public Class Form1
                     ' Only matches before the free-text marker count, so notes text that looks
                     ' like a backup line cannot override a saved field.
                     If SaveLoc > 0 And SaveLoc < SaveLoc2 Then
-                        MyValue = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
+                        LineEnd = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
                         SaveLoc = InStr(SaveLoc + 1, RTB_Temp.Text, " = ") + 3
-                        If SaveLoc > 3 And SaveLoc < MyValue Then
-                            GameBoardLabels(TempCounter).Text = Mid(RTB_Temp.Text, SaveLoc, MyValue - SaveLoc)
+                        If SaveLoc > 3 And SaveLoc < LineEnd Then
+                            GameBoardLabels(TempCounter).Text = Mid(RTB_Temp.Text, SaveLoc, LineEnd - SaveLoc)
                         End If
                     End If
                     SaveLoc = InStr(RTB_Temp.Text, Chr(10) & "Label" & TempCounter.ToString & " Colour = ") 'Colour
                     If SaveLoc > 0 And SaveLoc < SaveLoc2 Then
                         SaveLoc = InStr(SaveLoc + 1, RTB_Temp.Text, " = ")
-                        MyValue = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
-                        ColourValue = MakeNumber(Mid(RTB_Temp.Text, SaveLoc, MyValue - SaveLoc))
+                        LineEnd = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
+                        StoredIndex = MakeNumber(Mid(RTB_Temp.Text, SaveLoc, LineEnd - SaveLoc))
                         ' Indexes that are out of range fall back to entry 0, so a stale backup
                         ' cannot point past the colour list.
-                        If ColourValue >= Colours.Length Then ColourValue = 0
-                        LabelColours.SetValue(ColourValue, TempCounter)
-                        GameBoardLabels(TempCounter).BackColor = CType(Colours.GetValue(ColourValue), Color)
-                        GameBoardLabels(TempCounter).ForeColor = CType(Colours2.GetValue(ColourValue), Color)
+                        If StoredIndex >= Colours.Length Then StoredIndex = 0
+                        LabelColours.SetValue(StoredIndex, TempCounter)
+                        GameBoardLabels(TempCounter).BackColor = CType(Colours.GetValue(StoredIndex), Color)
+                        GameBoardLabels(TempCounter).ForeColor = CType(Colours2.GetValue(StoredIndex), Color)
                     End If
                     SaveLoc = InStr(RTB_Temp.Text, Chr(10) & "Label" & TempCounter.ToString & " Font = ") 'Font
                     If SaveLoc > 0 And SaveLoc < SaveLoc2 Then
                         SaveLoc = InStr(SaveLoc + 1, RTB_Temp.Text, " = ")
-                        MyValue = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
-                        ColourValue = MakeNumber(Mid(RTB_Temp.Text, SaveLoc, MyValue - SaveLoc))
-                        If ColourValue >= FontTypes.Length Then ColourValue = 0
-                        LabelFonts.SetValue(ColourValue, TempCounter)
-                        GameBoardLabels(TempCounter).Font = CType(FontTypes.GetValue(ColourValue), Font)
+                        LineEnd = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
+                        StoredIndex = MakeNumber(Mid(RTB_Temp.Text, SaveLoc, LineEnd - SaveLoc))
+                        If StoredIndex >= FontTypes.Length Then StoredIndex = 0
+                        LabelFonts.SetValue(StoredIndex, TempCounter)
+                        GameBoardLabels(TempCounter).Font = CType(FontTypes.GetValue(StoredIndex), Font)
                     End If
                     ' The radio button is checked only on an exact "True" line. Otherwise it is
                     ' cleared.
@@ -250,8 +250,8 @@ Partial Public Class Form1
                 If SaveLoc > 0 And SaveLoc < SaveLoc2 Then
                     ' 12 is the length of the line feed plus "HostName = ".
                     SaveLoc = SaveLoc + 12
-                    MyValue = InStr(SaveLoc, RTB_Temp.Text, Chr(10))
-                    TB_HostName.Text = Mid(RTB_Temp.Text, SaveLoc, MyValue - SaveLoc)
+                    LineEnd = InStr(SaveLoc, RTB_Temp.Text, Chr(10))
+                    TB_HostName.Text = Mid(RTB_Temp.Text, SaveLoc, LineEnd - SaveLoc)
                 End If
                 Button_GetGameBoard.Enabled = True
                 Button_Register.Visible = False
