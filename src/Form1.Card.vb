@@ -10,7 +10,7 @@ Partial Public Class Form1
 #Region "Manual Host"
     Private Function RefreshManualHost()
         Dim LineFeedPos As Integer = 1, ColonPos As Integer = 1, LineStart As Integer = 1, NewHost As String
-        Dim TempString As Object = New String(vbNullChar, 32678)
+        Dim TempString As String = New String(vbNullChar, 32678)
         RTB_Temp.Text = DapiGetText(TempString, Len(TempString), 1500)
         ' A grab with fewer than 6 characters is treated as a timeout and leaves the host list
         ' unchanged.
@@ -58,7 +58,7 @@ Partial Public Class Form1
                     ' The 28 entries form four groups of seven, indexed 1 to 28: suspects 1-7,
                     ' victims 8-14, rooms 15-21 and weapons 22-28.
                     If GameBoardRB(I1 * 7 + I2).Checked = True Then
-                        AfterSend.SetValue(GameBoardLabels(I1 * 7 + I2).Text.ToString, I1 + 1)
+                        AfterSend(I1 + 1) = GameBoardLabels(I1 * 7 + I2).Text
                         ' Setting I2 past 7 ends the group at its first checked button, so the
                         ' error below fires only when a group has none checked.
                         I2 = 8
@@ -69,7 +69,7 @@ Partial Public Class Form1
             Next
             If AllSelected Then
                 ' The private form is the four names separated by commas, with a trailing comma.
-                guess = AfterSend.GetValue(1).ToString & "," & AfterSend.GetValue(2).ToString & "," & AfterSend.GetValue(3).ToString & "," & AfterSend.GetValue(4).ToString & ","
+                guess = AfterSend(1) & "," & AfterSend(2) & "," & AfterSend(3) & "," & AfterSend(4) & ","
                 DapiESP(TB_HostName.Text, guess, 5000)
             Else : MsgBox("Error, You need to select 1 in each of Suspects,Victims,Rooms & Weapons")
             End If
@@ -83,7 +83,7 @@ Partial Public Class Form1
             For I1 = 0 To 3
                 For I2 = 1 To 7
                     If GameBoardRB(I1 * 7 + I2).Checked = True Then
-                        AfterSend.SetValue(GameBoardLabels(I1 * 7 + I2).Text.ToString, I1 + 1)
+                        AfterSend(I1 + 1) = GameBoardLabels(I1 * 7 + I2).Text
                         I2 = 8
                     ElseIf I2 = 7 Then
                         AllSelected = False
@@ -91,7 +91,7 @@ Partial Public Class Form1
                 Next
             Next
             If AllSelected Then
-                guess = AfterSend.GetValue(1).ToString & " killed " & AfterSend.GetValue(2).ToString & " in " & AfterSend.GetValue(3).ToString & " with the " & AfterSend.GetValue(4).ToString
+                guess = AfterSend(1) & " killed " & AfterSend(2) & " in " & AfterSend(3) & " with the " & AfterSend(4)
                 DapiSpeak(guess, 5000)
             Else : MsgBox("Error, You need to select 1 in each of Suspects,Victims,Rooms & Weapons")
             End If
@@ -107,21 +107,21 @@ Partial Public Class Form1
     Private Sub GameBoardLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim LabNum As Integer = MakeNumber(CType(sender, Control).Name), CurIndex As Integer
         If RightClick Then
-            CurIndex = LabelFonts.GetValue(LabNum)
+            CurIndex = LabelFonts(LabNum)
             CurIndex += 1
             ' Both cycles wrap back to index 0 after the last entry.
             If CurIndex >= FontTypes.Length Then CurIndex = 0
-            LabelFonts.SetValue(CurIndex, LabNum)
-            GameBoardLabels(LabNum).Font = CType(FontTypes.GetValue(CurIndex), Font)
+            LabelFonts(LabNum) = CurIndex
+            GameBoardLabels(LabNum).Font = FontTypes(CurIndex)
         Else
-            CurIndex = LabelColours.GetValue(LabNum)
+            CurIndex = LabelColours(LabNum)
             CurIndex += 1
             If CurIndex >= Colours.Length Then CurIndex = 0
-            LabelColours.SetValue(CurIndex, LabNum)
+            LabelColours(LabNum) = CurIndex
             ' Colours and Colours2 are parallel, giving the back and fore colour for the same
             ' index.
-            GameBoardLabels(LabNum).BackColor = CType(Colours.GetValue(CurIndex), Color)
-            GameBoardLabels(LabNum).ForeColor = CType(Colours2.GetValue(CurIndex), Color)
+            GameBoardLabels(LabNum).BackColor = Colours(CurIndex)
+            GameBoardLabels(LabNum).ForeColor = Colours2(CurIndex)
         End If
         RunBackUp()
         RightClick = False
@@ -142,9 +142,9 @@ Partial Public Class Form1
         Else
             GameBoardRB(LabNum).Enabled = True
             GameBoardLabels(LabNum).Enabled = True
-            GameBoardLabels(LabNum).Font = CType(FontTypes.GetValue(LabelFonts.GetValue(LabNum)), Font)
-            GameBoardLabels(LabNum).BackColor = CType(Colours.GetValue(LabelColours.GetValue(LabNum)), Color)
-            GameBoardLabels(LabNum).ForeColor = CType(Colours2.GetValue(LabelColours.GetValue(LabNum)), Color)
+            GameBoardLabels(LabNum).Font = FontTypes(LabelFonts(LabNum))
+            GameBoardLabels(LabNum).BackColor = Colours(LabelColours(LabNum))
+            GameBoardLabels(LabNum).ForeColor = Colours2(LabelColours(LabNum))
         End If
         RunBackUp()
     End Sub
@@ -167,17 +167,17 @@ Partial Public Class Form1
                 For TempCounter As Integer = 1 To 28
                     ' Each value runs to the end of its line, so label text containing a line feed
                     ' would not read back intact.
-                    RTB_Temp.AppendText("Label" & TempCounter.ToString & " Text = " & GameBoardLabels(TempCounter).Text.ToString & Chr(10))
-                    RTB_Temp.AppendText("Label" & TempCounter.ToString & " Colour = " & LabelColours.GetValue(TempCounter).ToString & Chr(10))
-                    RTB_Temp.AppendText("Label" & TempCounter.ToString & " Font = " & LabelFonts.GetValue(TempCounter).ToString & Chr(10))
+                    RTB_Temp.AppendText("Label" & TempCounter.ToString & " Text = " & GameBoardLabels(TempCounter).Text & Chr(10))
+                    RTB_Temp.AppendText("Label" & TempCounter.ToString & " Colour = " & LabelColours(TempCounter).ToString & Chr(10))
+                    RTB_Temp.AppendText("Label" & TempCounter.ToString & " Font = " & LabelFonts(TempCounter).ToString & Chr(10))
                     RTB_Temp.AppendText("CheckBox" & TempCounter.ToString & " State = " & GameBoardCB(TempCounter).CheckState.ToString & Chr(10))
                     RTB_Temp.AppendText("RadioButton" & TempCounter.ToString & " State = " & GameBoardRB(TempCounter).Checked.ToString & Chr(10))
                 Next
-                RTB_Temp.AppendText("HostName = " & TB_HostName.Text.ToString & Chr(10))
+                RTB_Temp.AppendText("HostName = " & TB_HostName.Text & Chr(10))
                 ' The free text must stay last. Recover takes everything after this marker, which
                 ' lets the notes hold line feeds of their own.
                 RTB_Temp.AppendText("*%* MiscFreeText *%*" & Chr(10))
-                RTB_Temp.AppendText(TextBox1.Text.ToString)
+                RTB_Temp.AppendText(TextBox1.Text)
                 RTB_Temp.SaveFile(recoverpath & "\GetAClueCard.hbu", RichTextBoxStreamType.PlainText) 'Save File
                 RunningSave = False
             End If
@@ -220,9 +220,9 @@ Partial Public Class Form1
                         ' Indexes that are out of range fall back to entry 0, so a stale backup
                         ' cannot point past the colour list.
                         If StoredIndex >= Colours.Length Then StoredIndex = 0
-                        LabelColours.SetValue(StoredIndex, TempCounter)
-                        GameBoardLabels(TempCounter).BackColor = CType(Colours.GetValue(StoredIndex), Color)
-                        GameBoardLabels(TempCounter).ForeColor = CType(Colours2.GetValue(StoredIndex), Color)
+                        LabelColours(TempCounter) = StoredIndex
+                        GameBoardLabels(TempCounter).BackColor = Colours(StoredIndex)
+                        GameBoardLabels(TempCounter).ForeColor = Colours2(StoredIndex)
                     End If
                     SaveLoc = InStr(RTB_Temp.Text, Chr(10) & "Label" & TempCounter.ToString & " Font = ") 'Font
                     If SaveLoc > 0 And SaveLoc < SaveLoc2 Then
@@ -230,8 +230,8 @@ Partial Public Class Form1
                         LineEnd = InStr(SaveLoc + 1, RTB_Temp.Text, Chr(10))
                         StoredIndex = MakeNumber(Mid(RTB_Temp.Text, SaveLoc, LineEnd - SaveLoc))
                         If StoredIndex >= FontTypes.Length Then StoredIndex = 0
-                        LabelFonts.SetValue(StoredIndex, TempCounter)
-                        GameBoardLabels(TempCounter).Font = CType(FontTypes.GetValue(StoredIndex), Font)
+                        LabelFonts(TempCounter) = StoredIndex
+                        GameBoardLabels(TempCounter).Font = FontTypes(StoredIndex)
                     End If
                     ' The radio button is checked only on an exact "True" line. Otherwise it is
                     ' cleared.

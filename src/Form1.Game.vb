@@ -174,10 +174,10 @@ Partial Public Class Form1
         Colours2(6) = Color.Black
         Colours2(7) = Color.LightYellow
         ' All four fonts are 8.25 pt bold Microsoft Sans Serif and differ only in the added style.
-        FontTypes(0) = New Font("Microsoft Sans Serif", 8.25!, CType(FontStyle.Bold, System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        FontTypes(1) = New Font("Microsoft Sans Serif", 8.25!, CType(FontStyle.Bold Or FontStyle.Italic, System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        FontTypes(2) = New Font("Microsoft Sans Serif", 8.25!, CType(FontStyle.Bold Or FontStyle.Underline, System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        FontTypes(3) = New Font("Microsoft Sans Serif", 8.25!, CType(FontStyle.Bold Or FontStyle.Strikeout, System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        FontTypes(0) = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        FontTypes(1) = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        FontTypes(2) = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold Or FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        FontTypes(3) = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold Or FontStyle.Strikeout, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 
     End Sub
 
@@ -255,9 +255,8 @@ Partial Public Class Form1
     Private Sub Button_dapiRefresh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_dapiRefresh.Click
         ' The buffer is 32678 NUL characters and its length is passed with it, so the call can
         ' fill at most that many characters.
-        Dim temp As Object = New [String](ChrW(0), 32678)
-        Dim tempString As [String] = temp
-        temp = DapiGetVZWindowList(tempString, Len(temp), 1000)
+        Dim temp As String = New String(ChrW(0), 32678)
+        temp = DapiGetVZWindowList(temp, Len(temp), 1000)
         ' Window names are read as fixed 8-character fields at a stride of 9 (one separator
         ' character): 1, 10, 19, 28, 37. For example, the second starts at 1 + 8 + 1 = 10.
         TextBox11.Text = Mid(temp, 1, 8)
@@ -275,7 +274,7 @@ Partial Public Class Form1
             RadioButton1.Enabled = True
             temp = TextBox11.Text
             TextBox11.Text = "1st Avie Logged in - "
-            TextBox11.AppendText(CType(temp, String))
+            TextBox11.AppendText(temp)
         End If
         If TextBox12.Text = "" Then
             RadioButton2.Enabled = False
@@ -283,7 +282,7 @@ Partial Public Class Form1
             RadioButton2.Enabled = True
             temp = TextBox12.Text
             TextBox12.Text = "2nd Avie Logged in - "
-            TextBox12.AppendText(CType(temp, String))
+            TextBox12.AppendText(temp)
         End If
         If TextBox13.Text = "" Then
             RadioButton3.Enabled = False
@@ -291,7 +290,7 @@ Partial Public Class Form1
             RadioButton3.Enabled = True
             temp = TextBox13.Text
             TextBox13.Text = "3rd Avie Logged in - "
-            TextBox13.AppendText(CType(temp, String))
+            TextBox13.AppendText(temp)
         End If
         If TextBox14.Text = "" Then
             RadioButton4.Enabled = False
@@ -299,7 +298,7 @@ Partial Public Class Form1
             RadioButton4.Enabled = True
             temp = TextBox14.Text
             TextBox14.Text = "4th Avie Logged in - "
-            TextBox14.AppendText(CType(temp, String))
+            TextBox14.AppendText(temp)
         End If
         If TextBox15.Text = "" Then
             RadioButton5.Enabled = False
@@ -307,7 +306,7 @@ Partial Public Class Form1
             RadioButton5.Enabled = True
             temp = TextBox15.Text
             TextBox15.Text = "5th Avie Logged in - "
-            TextBox15.AppendText(CType(temp, String))
+            TextBox15.AppendText(temp)
         End If
     End Sub
 
@@ -348,12 +347,12 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim temp As Object = New [String](ChrW(0), 32678)
+        Dim temp As String = New String(ChrW(0), 32678)
         Dim ML As Integer = 1
         Dim StartPos As Integer = 1
         Dim EndPos As Integer = 1
         Dim LastPos As Integer = 1
-        RTB_Temp.Text = DapiGetText(CType(temp, String), Len(temp), 1500)
+        RTB_Temp.Text = DapiGetText(temp, Len(temp), 1500)
         ML = 1
         StartPos = 2
         LastPos = 3
@@ -488,9 +487,9 @@ Partial Public Class Form1
         ' Slots 0 to 4 hold the chat position of each Newboard line. Only 1 to 4 are checked and
         ' read.
         Dim NewBoard(4) As Integer
-        Dim temp As Object = New [String](ChrW(0), 32678)
+        Dim temp As String = New String(ChrW(0), 32678)
         Dim Cnt As Integer = 1
-        RTB_Temp.Text = DapiGetText(CType(temp, String), Len(temp), 1500)
+        RTB_Temp.Text = DapiGetText(temp, Len(temp), 1500)
 
         If RTB_Temp.TextLength < 6 Then
             MsgBox("Dapi Time Out, Error no text grabbed")
@@ -517,18 +516,18 @@ Partial Public Class Form1
                 If StartPos > 0 Then ML = StartPos
             End While
 
-            NewBoard.SetValue(ML, Cnt)
+            NewBoard(Cnt) = ML
         Next
 
-        If NewBoard.GetValue(1) <= 0 OrElse NewBoard.GetValue(2) <= 0 OrElse NewBoard.GetValue(3) <= 0 OrElse NewBoard.GetValue(4) <= 0 Then
+        If NewBoard(1) <= 0 OrElse NewBoard(2) <= 0 OrElse NewBoard(3) <= 0 OrElse NewBoard(4) <= 0 Then
             MsgBox("Error, Unable to find the full Game Board")
             GoTo ExitCodeLine
         End If
         Dim Cnt2 As Integer
         For Cnt = 0 To 3
-            ML = InStr(NewBoard.GetValue(Cnt + 1), RTB_Temp.Text, "::")
+            ML = InStr(NewBoard(Cnt + 1), RTB_Temp.Text, "::")
             ' If no line feed follows the board line, EndPos is 0 and that board is left unfilled.
-            EndPos = InStr(NewBoard.GetValue(Cnt + 1) + 2, RTB_Temp.Text, Chr(10))
+            EndPos = InStr(NewBoard(Cnt + 1) + 2, RTB_Temp.Text, Chr(10))
             If ML < EndPos AndAlso ML > 0 Then
                 ML = ML + 2
                 StartPos = InStr(ML, RTB_Temp.Text, ",")
@@ -541,7 +540,7 @@ Partial Public Class Form1
                     GameBoardLabels(Cnt * 7 + Cnt2).Text = Mid(RTB_Temp.Text, ML, StartPos - ML)
                     ToolTip1.SetToolTip(GameBoardLabels(Cnt * 7 + Cnt2), Mid(RTB_Temp.Text, ML, StartPos - ML))
                     ML = StartPos + 1
-                    StartPos = InStr(ML, RTB_Temp.Text, CStr(","))
+                    StartPos = InStr(ML, RTB_Temp.Text, ",")
                     Cnt2 = Cnt2 + 1
                 End While
             End If
