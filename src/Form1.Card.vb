@@ -151,7 +151,7 @@ Partial Public Class Form1
     Private Sub GameBoardRB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RunBackUp()
     End Sub
-    Private Sub TextBox1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.Leave
+    Private Sub TextBox1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_Notes.Leave
         RunBackUp()
     End Sub
     Private Function RunBackUp()
@@ -177,7 +177,7 @@ Partial Public Class Form1
                 ' The free text must stay last. Recover takes everything after this marker, which
                 ' lets the notes hold line feeds of their own.
                 RTB_Temp.AppendText("*%* MiscFreeText *%*" & Chr(10))
-                RTB_Temp.AppendText(TextBox1.Text)
+                RTB_Temp.AppendText(TB_Notes.Text)
                 RTB_Temp.SaveFile(recoverpath & "\GetAClueCard.hbu", RichTextBoxStreamType.PlainText) 'Save File
                 RunningSave = False
             End If
@@ -198,7 +198,7 @@ Partial Public Class Form1
             ' SaveLoc2 + 21.
             SaveLoc2 = InStr(RTB_Temp.Text, Chr(10) & "*%* MiscFreeText *%*" & Chr(10)) + 1
             If SaveLoc2 > 1 Then
-                TextBox1.Text = Replace(Mid(RTB_Temp.Text, SaveLoc2 + 21), Chr(10), vbCrLf)
+                TB_Notes.Text = Replace(Mid(RTB_Temp.Text, SaveLoc2 + 21), Chr(10), vbCrLf)
                 For TempCounter As Integer = 1 To 28
                     ' The line feed before the key anchors it to a line start. The space after the
                     ' number keeps "Label1" from matching "Label10".

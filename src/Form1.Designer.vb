@@ -29,13 +29,13 @@ Partial Public Class Form1
         Me.Button_Register = New System.Windows.Forms.Button
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MI_File = New System.Windows.Forms.MenuItem
         Me.MI_Recover = New System.Windows.Forms.MenuItem
         Me.MenuItem2 = New System.Windows.Forms.MenuItem
         Me.MI_ReSet = New System.Windows.Forms.MenuItem
         Me.MenuItem4 = New System.Windows.Forms.MenuItem
         Me.MI_Exit = New System.Windows.Forms.MenuItem
-        Me.MenuItem5 = New System.Windows.Forms.MenuItem
+        Me.MI_View = New System.Windows.Forms.MenuItem
         Me.MI_ViewWindowSelect = New System.Windows.Forms.MenuItem
         Me.MI_AlwaysOnTop = New System.Windows.Forms.MenuItem
         Me.Button_GetGameBoard = New System.Windows.Forms.Button
@@ -128,7 +128,7 @@ Partial Public Class Form1
         Me.RB_GameBoard18 = New System.Windows.Forms.RadioButton
         Me.RB_GameBoard20 = New System.Windows.Forms.RadioButton
         Me.RB_GameBoard16 = New System.Windows.Forms.RadioButton
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.TB_Notes = New System.Windows.Forms.TextBox
         Me.Button_SendPrivateGuess = New System.Windows.Forms.Button
         Me.GB_ManualHost = New System.Windows.Forms.GroupBox
         Me.Button_RefreshManualHost = New System.Windows.Forms.Button
@@ -337,13 +337,13 @@ Partial Public Class Form1
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem5})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MI_File, Me.MI_View})
         '
-        'MenuItem1
+        'MI_File
         '
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MI_Recover, Me.MenuItem2, Me.MI_ReSet, Me.MenuItem4, Me.MI_Exit})
-        Me.MenuItem1.Text = "File"
+        Me.MI_File.Index = 0
+        Me.MI_File.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MI_Recover, Me.MenuItem2, Me.MI_ReSet, Me.MenuItem4, Me.MI_Exit})
+        Me.MI_File.Text = "File"
         '
         'MI_Recover
         '
@@ -370,11 +370,11 @@ Partial Public Class Form1
         Me.MI_Exit.Index = 4
         Me.MI_Exit.Text = "Exit"
         '
-        'MenuItem5
+        'MI_View
         '
-        Me.MenuItem5.Index = 1
-        Me.MenuItem5.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MI_ViewWindowSelect, Me.MI_AlwaysOnTop})
-        Me.MenuItem5.Text = "View"
+        Me.MI_View.Index = 1
+        Me.MI_View.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MI_ViewWindowSelect, Me.MI_AlwaysOnTop})
+        Me.MI_View.Text = "View"
         '
         'MI_ViewWindowSelect
         '
@@ -1276,15 +1276,15 @@ Partial Public Class Form1
         Me.RB_GameBoard16.TabIndex = 2
         Me.RB_GameBoard16.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
-        'TextBox1
+        'TB_Notes
         '
-        Me.TextBox1.Location = New System.Drawing.Point(8, 280)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox1.Size = New System.Drawing.Size(288, 88)
-        Me.TextBox1.TabIndex = 31
-        Me.TextBox1.Text = "Notes"
+        Me.TB_Notes.Location = New System.Drawing.Point(8, 280)
+        Me.TB_Notes.Multiline = True
+        Me.TB_Notes.Name = "TB_Notes"
+        Me.TB_Notes.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TB_Notes.Size = New System.Drawing.Size(288, 88)
+        Me.TB_Notes.TabIndex = 31
+        Me.TB_Notes.Text = "Notes"
         '
         'Button_SendPrivateGuess
         '
@@ -1356,7 +1356,7 @@ Partial Public Class Form1
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 13)
         Me.ClientSize = New System.Drawing.Size(306, 427)
         Me.Controls.Add(Me.Button_RollPls)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.TB_Notes)
         Me.Controls.Add(Me.GB_Suspects)
         Me.Controls.Add(Me.RTB_Temp)
         Me.Controls.Add(Me.Button_WTG)

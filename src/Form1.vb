@@ -54,7 +54,7 @@ Partial Public Class Form1
     Friend WithEvents Button_SelectManualHost As System.Windows.Forms.Button
     Friend WithEvents Button_RefreshManualHost As System.Windows.Forms.Button
     Friend WithEvents CB_ManualHost As System.Windows.Forms.ComboBox
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Notes As System.Windows.Forms.TextBox
     Friend WithEvents CB_GameBoard7 As System.Windows.Forms.CheckBox
     Friend WithEvents GB_Suspects As System.Windows.Forms.GroupBox
     Friend WithEvents CB_GameBoard4 As System.Windows.Forms.CheckBox
@@ -64,9 +64,9 @@ Partial Public Class Form1
     Friend WithEvents GameBoard14 As System.Windows.Forms.Label
     Friend WithEvents MI_AlwaysOnTop As System.Windows.Forms.MenuItem
     Friend WithEvents MI_ViewWindowSelect As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents MI_View As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MI_File As System.Windows.Forms.MenuItem
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents CB_GameBoard8 As System.Windows.Forms.CheckBox

@@ -274,8 +274,8 @@ Public Class CardTests
         ClickName(1)
         Card.CB_GameBoard2.CheckState = CheckState.Indeterminate
         Card.RB_GameBoard3.PerformClick()
-        Card.TextBox1.Text = "Plum lied" & vbCrLf & "ask Tudor"
-        Card.TextBox1.Focus()
+        Card.TB_Notes.Text = "Plum lied" & vbCrLf & "ask Tudor"
+        Card.TB_Notes.Focus()
         Card.Button_WTG.Focus()
         Dim lines As String = Backup()
         StringAssert.StartsWith("Get A Clue Backup File" & vbLf & "Label1 Text = Scarlet" & vbLf & "Label1 Colour = 1" & vbLf & "Label1 Font = 0" & vbLf, lines)
@@ -286,7 +286,7 @@ Public Class CardTests
 
     <Test> Public Sub RecoverRestoresTheCard()
         RegisterAndGetBoard()
-        Card.TextBox1.Text = "Plum lied" & vbCrLf & "ask Tudor"
+        Card.TB_Notes.Text = "Plum lied" & vbCrLf & "ask Tudor"
         ClickName(1)
         OpenRightClickMenu()
         ClickName(4)
@@ -302,7 +302,7 @@ Public Class CardTests
         Assert.IsTrue(Form1.GameBoardLabels(2).Font.Strikeout)
         Assert.IsTrue(Card.RB_GameBoard3.Checked)
         Assert.AreEqual("HostA", Card.TB_HostName.Text)
-        Assert.AreEqual("Plum lied" & vbCrLf & "ask Tudor", Card.TextBox1.Text)
+        Assert.AreEqual("Plum lied" & vbCrLf & "ask Tudor", Card.TB_Notes.Text)
         Assert.IsTrue(Card.Button_SendPrivateGuess.Enabled)
         Assert.IsTrue(Card.Button_SendPublicGuess.Enabled)
         Assert.IsFalse(Card.Button_Register.Visible)
