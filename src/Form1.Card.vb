@@ -151,7 +151,7 @@ Partial Public Class Form1
     Private Sub GameBoardRB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RunBackUp()
     End Sub
-    Private Sub TextBox1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_Notes.Leave
+    Private Sub TB_Notes_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_Notes.Leave
         RunBackUp()
     End Sub
     Private Function RunBackUp()
